@@ -1,0 +1,197 @@
+Imports System.ComponentModel
+Imports System.IO.Ports
+Imports System.Net.Sockets
+Imports System.Threading
+
+Partial Public Class MainWindow
+    Inherits System.Windows.Forms.Form
+
+#Region "Thread Safe Callbacks"
+    Private Sub BackgroundWorkerSend_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerSend.DoWork
+
+        If (HoldBackgroundworker) Then Exit Sub
+        commandTransaction = New sendResult()
+        Dim TimeNow As DateTime = DateTime.Now
+        ' The parts are not zero-padded, so 9:05:03 appears as "9:5:3".
+        commandTransaction.timeStamp = TimeNow.Hour.ToString & ":" & TimeNow.Minute.ToString & ":" & TimeNow.Second.ToString
+
+        If SendBuffer.Count = 0 Then
+        ElseIf SendBuffer.Count > 0 Then
+            Dim SendEventArguments As ArrayList = New ArrayList()
+            ' Each queue entry is an ArrayList of command, print flag and program code, in that
+            ' order.
+            SendEventArguments = SendBuffer.Item(0)
+            commandTransaction.originalCommand = SendEventArguments.Item(0)
+            commandTransaction.shouldPrint = SendEventArguments.Item(1)
+            commandTransaction.programCode = SendEventArguments.Item(2)
+            ' The entry is removed before sending, so a failed exchange is not retried.
+            SendBuffer.RemoveAt(0)
+
+            If commandTransaction.originalCommand.Contains("PR ") Then
+                ' The tag is everything after the first three characters, taken before tabs are
+                ' removed.
+                commandTransaction.tag = commandTransaction.originalCommand.Substring(3, commandTransaction.originalCommand.Count - 3)
+                commandTransaction.responseExpected = True
+            End If
+            If commandTransaction.originalCommand.Contains(vbTab) Then
+                commandTransaction.originalCommand = commandTransaction.originalCommand.Replace(vbTab, "")
+            End If
+
+            If (UseAddressPrefix <> 0) Then
+                commandTransaction.convertedCommand = AddressPrefix & commandTransaction.originalCommand
+            Else
+                commandTransaction.convertedCommand = commandTransaction.originalCommand
+            End If
+
+
+            commandTransaction.checkSum = checkSum(commandTransaction.convertedCommand)
+
+            If UseChecksum <> 0 Then commandTransaction.convertedCommand = commandTransaction.convertedCommand & commandTransaction.checkSum
+            ' The Integer flags are combined bitwise, so a nonzero result (either flag set) ends
+            ' the line with LF, while plain commands end with CR.
+            If UseChecksum Or UseAddressPrefix Then
+                commandTransaction.convertedCommand = commandTransaction.convertedCommand & Chr(10)
+            Else
+                commandTransaction.convertedCommand = commandTransaction.convertedCommand & Chr(13)
+            End If
+
+            Try
+                If SerialPort1.IsOpen Then
+                    commandTransaction.connection = True
+                    ' Unsolicited bytes are drained first so they are not taken as part of this
+                    ' command's reply.
+                    While SerialPort1.BytesToRead > 0
+                        commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & Chr(SerialPort1.ReadChar())
+                    End While
+                    Dim k As Integer
+                    For k = 1 To commandTransaction.convertedCommand.Length
+                        Dim TempBytes As Byte() = New Byte() {Asc(Mid(commandTransaction.convertedCommand, k, 1))}
+                        SerialPort1.Write(TempBytes, 0, TempBytes.Length)
+                    Next
+                    Wait(50)
+                    ' Reading stops as soon as the buffer is empty, with a 1 ms pause between
+                    ' characters.
+                    While SerialPort1.BytesToRead > 0
+                        commandTransaction.responseFull = commandTransaction.responseFull & Chr(SerialPort1.ReadChar())
+                        Wait(1)
+                    End While
+
+                ElseIf ClientSocket.Connected Then
+                    ' testValue records the last step reached and is shown in the error message.
+                    testValue = 0
+                    commandTransaction.connection = True
+                    ' This buffer holds 101 bytes, and unfilled slots remain zero and are appended
+                    ' as NUL characters.
+                    Dim instream(100) As Byte
+                    testValue = 2
+                    If (ClientSocket.GetStream().DataAvailable) Then
+                        testValue = 3
+                        Try
+                            ClientSocket.GetStream().Read(instream, 0, instream.Length)
+                            testValue = 4
+                            commandTransaction.responseBeforeCommand = String.Empty
+                            For Each asciibyte In instream
+                                commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & ChrW(asciibyte)
+                            Next
+                        Catch ex As Exception
+                        End Try
+
+
+                    End If
+
+                    OutStream = System.Text.Encoding.ASCII.GetBytes(commandTransaction.convertedCommand)
+                    testValue = 5
+                    ClientSocket.GetStream().Write(OutStream, 0, OutStream.Length)
+                    testValue = 6
+                    Wait(50)
+                    Dim instream2(100) As Byte
+                    ' A single Read takes at most 101 bytes. Any remainder is collected before the
+                    ' next command.
+                    ClientSocket.GetStream().Read(instream2, 0, instream2.Length)
+                    testValue = 7
+                    commandTransaction.responseFull = String.Empty
+                    ' Bytes below 32 are dropped, including the zero padding, CR, LF, ACK (6) and
+                    ' NAK (21), so ackReceived and nakReceived can only be set from serial
+                    ' replies.
+                    For Each asciibyte In instream2
+                        If (asciibyte > 31) Then commandTransaction.responseFull = commandTransaction.responseFull & ChrW(asciibyte)
+                    Next
+                    testValue = 8
+                Else
+                    commandTransaction.connection = False
+                End If
+            Catch ex As Exception
+
+                If ClientSocket.Connected Or SerialPort1.IsOpen Then
+                    If CheckBoxShowAllComErrors.Checked Then
+                        commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & Chr(13) & Chr(10) & " Message Send/Receive Error: " & testValue & " " & ex.Message
+                    Else
+                        MsgBox("Message Send/Receive Error: " & testValue & ", " & ex.Message)
+                    End If
+                End If
+            End Try
+
+            Try
+                If commandTransaction.responseFull.Count > 0 Then
+                    commandTransaction.responded = True
+                    Dim j As Integer = 0
+                    While commandTransaction.responseFull.Count > j
+                        ' Printable ASCII from 32 to 126 is copied as is. Any other character is
+                        ' written as its code, for example CR as "<13>".
+                        If (Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) > 31) And (Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) < 127) Then
+                            commandTransaction.responesFullNonPrinting = commandTransaction.responesFullNonPrinting & commandTransaction.responseFull.Substring(j, 1)
+                        Else
+                            commandTransaction.responesFullNonPrinting = commandTransaction.responesFullNonPrinting & "<" & Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) & ">"
+                        End If
+                        j = j + 1
+                    End While
+
+                    If commandTransaction.responseFull.Contains("?") Then commandTransaction.questionReceived = True
+                    If commandTransaction.responseFull.Contains(Convert.ToString(Chr(6))) Then commandTransaction.ackReceived = True
+                    If commandTransaction.responseFull.Contains(Convert.ToString(Chr(21))) Then commandTransaction.nakReceived = True
+                    If commandTransaction.responseFull.Contains(commandTransaction.originalCommand) Then
+                        ' The echo is assumed to start at position 0, and only the terminator is
+                        ' skipped. For example, a converted command "PR X" plus CR has length 5,
+                        ' so the text from index 4 onward is kept. A reply shorter than that makes
+                        ' Substring throw, which silently skips the rest of the parsing.
+                        Dim startIndex As Integer = commandTransaction.convertedCommand.Count - 1
+                        Dim endIndex As Integer = commandTransaction.responseFull.Count
+                        commandTransaction.echoed = True
+                        commandTransaction.responseWithoutEcho = commandTransaction.responseFull.Substring(startIndex, endIndex - startIndex)
+                    Else
+                        commandTransaction.responseWithoutEcho = commandTransaction.responseFull
+                        commandTransaction.echoed = False
+                    End If
+                    j = 0
+                    While j < commandTransaction.responseWithoutEcho.Count
+                        Dim c As Char = commandTransaction.responseWithoutEcho.ElementAt(j)
+                        ' Digits, '-' and '.' are gathered from anywhere in the reply and joined,
+                        ' so "X=-1.5 V2" yields "-1.52".
+                        If (c = "-" Or c = "." Or c = "0" Or c = "1" Or c = "2" Or c = "3" Or c = "4" Or c = "5" Or c = "6" Or c = "7" Or c = "8" Or c = "9") Then commandTransaction.responseNumeric = commandTransaction.responseNumeric & c
+                        j = j + 1
+
+                    End While
+                    If commandTransaction.responseNumeric.Count > 0 Then
+                        commandTransaction.responseInteger = commandTransaction.responseNumeric
+                        ' Text that is not one valid number, such as "1.2.3", throws on
+                        ' conversion, and the exception is swallowed below.
+                        commandTransaction.responseFloat = trunc(commandTransaction.responseNumeric)
+                    End If
+                End If
+                Console.WriteLine(commandTransaction.originalCommand & " " & commandTransaction.responseFull)
+
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+#End Region
+
+    Public Function trunc(ByVal value As Double) As Double
+        ' CInt rounds to even rather than truncating: 1.23456 becomes 1234.56, then 1235, then
+        ' 1.235. Values above about 2,147,483.647 in magnitude overflow Int32 and throw.
+        Dim e As Integer = CInt(value * 1000)
+        value = e / 1000
+        Return value
+    End Function
+
+End Class

@@ -619,7 +619,7 @@ Partial Class MainWindow
         '
         Me.ComboBoxProgramVersion.Enabled = False
         Me.ComboBoxProgramVersion.FormattingEnabled = True
-        Me.ComboBoxProgramVersion.Items.AddRange(New Object() {"Standard V8 (Current)", "Standard V7", "Standard V6", "Standard V5", "Digital Dispense Start", "ZP001", "ZP004", "ZP005", "ZP006", "ZP007 ", "ZP009", "ZP011", "ZP012", "ZP013", "ZP014", "ZP016", "ZP017", "ZP018", "ZP019", "ZP020", "ZP021", "ZP022", "ZP024", "ZP025", "ZP026", "ZP027", "ZP028", "ZP029", "ZP031", "CP0001"})
+        Me.ComboBoxProgramVersion.Items.AddRange(New Object() {"Standard V8 (Current)", "Standard V7", "Standard V6", "Standard V5", "Digital Dispense Start", "ZP001", "ZP004", "ZP005", "ZP006", "ZP007", "ZP009", "ZP011", "ZP012", "ZP013", "ZP014", "ZP016", "ZP017", "ZP018", "ZP019", "ZP020", "ZP021", "ZP022", "ZP024", "ZP025", "ZP026", "ZP027", "ZP028", "ZP029", "ZP031", "CP0001"})
         Me.ComboBoxProgramVersion.Location = New System.Drawing.Point(44, 251)
         Me.ComboBoxProgramVersion.Name = "ComboBoxProgramVersion"
         Me.ComboBoxProgramVersion.Size = New System.Drawing.Size(230, 21)

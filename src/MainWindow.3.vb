@@ -99,7 +99,9 @@ Partial Public Class MainWindow
 
                     End If
 
-                    OutStream = System.Text.Encoding.ASCII.GetBytes(commandTransaction.convertedCommand)
+                    ' Each character goes out as its own byte, as on the serial line, so the checksum
+                    ' character (128 to 255) is not lost to ASCII's "?".
+                    OutStream = commandTransaction.convertedCommand.Select(Function(c) CByte(Asc(c))).ToArray()
                     testValue = 5
                     ClientSocket.GetStream().Write(OutStream, 0, OutStream.Length)
                     testValue = 6
@@ -182,6 +184,96 @@ Partial Public Class MainWindow
 
             Catch ex As Exception
             End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs on the UI thread after each DoWork: shows the exchange DoWork gathered, fills the
+    ''' fields from read replies, queues the background reads and starts the timer again.
+    ''' </summary>
+    Private Sub BackgroundWorkerSend_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerSend.RunWorkerCompleted
+        ' While held, DoWork made no new transaction, so the last one is not handled again.
+        If e.Error Is Nothing And Not HoldBackgroundworker Then
+            Dim t As sendResult = commandTransaction
+            LabelTimeStamp.Text = t.timeStamp
+            If t.originalCommand <> "" Then
+                Dim reply As String = t.responseWithoutEcho.Trim()
+                If t.connection And t.shouldPrint Then
+                    Dim before As String = t.responseBeforeCommand.Replace(Chr(0), "").Trim()
+                    If before <> "" Then RichTextBoxTerminalLog.AppendText(before & vbNewLine)
+                    If CheckBoxLogMode.Checked Then
+                        RichTextBoxTerminalLog.AppendText(t.timeStamp & " " & t.originalCommand & " " & t.responesFullNonPrinting & vbNewLine)
+                    Else
+                        RichTextBoxTerminalLog.AppendText(t.originalCommand & vbNewLine)
+                        If reply <> "" Then RichTextBoxTerminalLog.AppendText(reply & vbNewLine)
+                    End If
+                    RichTextBoxTerminalLog.SelectionStart = RichTextBoxTerminalLog.TextLength
+                    RichTextBoxTerminalLog.ScrollToCaret()
+                End If
+                deviceAvailable = If(t.responded, 1, 0)
+                LabelPumpAvailable.Text = If(t.responded, "Pump Available", "Pump Not Available")
+                LabelDataSent.Text = t.originalCommand
+                LabelDataReceived.Text = reply
+                If t.responseExpected And t.responseNumeric <> "" Then ShowReadValue(t)
+                If t.programCode Then ShowProgrammingProgress(t)
+            End If
+        End If
+        HoldBackgroundworker = CheckBoxPauseBackgroundCom.Checked
+        Dim linkOpen As Boolean = SerialPort1.IsOpen Or ClientSocket.Connected
+        LabelConnectionStatus.Text = If(linkOpen, "Connected", "No Connection")
+        If linkOpen And SendBuffer.Count = 0 And ProgrammingMode = 0 And Not HoldBackgroundworker Then Get_Info()
+        LabelBufferCount.Text = SendBuffer.Count
+        backgroundWorkerTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the number of a "PR XX" reply into the control tagged XX, each field taking the inverse
+    ''' of what its own ValueChanged handler sends.
+    ''' </summary>
+    Private Sub ShowReadValue(t As sendResult)
+        Select Case t.tag
+            Case "RR"
+                refillCount = t.responseInteger
+                LabelRefills.Text = "Refills: " & refillCount
+            Case "ZS"
+                saveCount = t.responseInteger
+                LabelSaves.Text = "Saves: " & saveCount
+            Case "VE"
+                _veValue = t.responseInteger
+        End Select
+        Dim field As Control = FindTaggedControl(t.tag)
+        If TypeOf field Is NumericUpDown Then
+            If dispenseEditing And (t.tag = "DT" Or t.tag = "DV") Then Exit Sub
+            Dim box As NumericUpDown = field
+            ' Only the amount and speed fields (AmountChanged) show decimals; they send the value
+            ' times Conversion, while port, hold and the other whole-number fields send it as is.
+            Dim value As Decimal = t.responseFloat
+            If box.DecimalPlaces > 0 Then value = value / Conversion
+            box.Value = Math.Min(box.Maximum, Math.Max(box.Minimum, value))
+        ElseIf TypeOf field Is CheckBox Then
+            CType(field, CheckBox).Checked = (t.responseInteger = 1)
+        ElseIf TypeOf field Is Label Then
+            field.Text = t.responseNumeric
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Moves the programming progress on and logs a programming line that failed.
+    ''' </summary>
+    Private Sub ShowProgrammingProgress(t As sendResult)
+        If t.questionReceived Or t.nakReceived Or Not t.responded Then
+            ProgramErrors = ProgramErrors & "Error: " & t.originalCommand & " replied: " & t.responesFullNonPrinting & vbNewLine
+            ProgramErrorsCount += 1
+        End If
+        ' What is still queued for programming is not done yet.
+        Dim waiting As Integer = SendBuffer.Cast(Of ArrayList)().Count(Function(items) items(2))
+        Dim done As Integer = programCount - waiting
+        ProgressBarProgrammingStatus.Maximum = programCount
+        ProgressBarProgrammingStatus.Value = Math.Max(0, done)
+        LabelProgrammingStatus.Text = "Programming: " & done & " of " & programCount
+        If waiting = 0 Then
+            LabelProgrammingStatus.Text = "Programming Complete, Errors: " & ProgramErrorsCount
+            ProgramErrors = ProgramErrors & "Programming Complete" & vbNewLine & "Errors: " & ProgramErrorsCount & vbNewLine
         End If
     End Sub
 #End Region

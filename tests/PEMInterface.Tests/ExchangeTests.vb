@@ -34,7 +34,7 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
-    Public Sub TerminalCommandIsSentUppercasedWithItsReplyAndKeptInHistory()
+    Public Sub TerminalCommandShowsItsReplyPlainOrAsLogLine()
         Ui.Run(Sub()
                    Dim pump As New TestPump()
                    pump.Answers("PR ZZ") = "7"
@@ -46,21 +46,9 @@ Public Class ExchangeTests
                    Assert.True(Ui.WaitFor(Function() Terminal(form).Contains("PR ZZ" & vbLf & "7" & vbLf)))
                    Assert.Equal("PR ZZ", form.LabelDataSent.Text)
                    Assert.Equal("7", form.LabelDataReceived.Text)
-                   Ui.Close(form)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub LogModeWritesOneTimeStampedLineAnExchange()
-        Ui.Run(Sub()
-                   Dim pump As New TestPump()
-                   pump.Answers("PR ZZ") = "7"
-                   Dim form = Ui.Connect(pump)
                    form.CheckBoxLogMode.Checked = True
-                   form.TabControl1.SelectedTab = form.TabPageTerminal
-                   form.ComboBoxTerminalInput1.Text = "PR ZZ"
                    form.ButtonTerminalSend1.PerformClick()
-                   Assert.True(Ui.WaitFor(Function() Regex.IsMatch(Terminal(form), "(^|\n)\d+:\d+:\d+ PR ZZ PR ZZ7\n")))
+                   Assert.True(Ui.WaitFor(Function() Regex.IsMatch(Terminal(form), "\n\d+:\d+:\d+ PR ZZ PR ZZ7\n")))
                    Ui.Close(form)
                End Sub)
     End Sub

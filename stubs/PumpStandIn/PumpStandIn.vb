@@ -8,9 +8,12 @@ Imports System.Text
 Module PumpStandIn
     Private ReadOnly Values As New Dictionary(Of String, String)
     Private ReadOnly Latin1 As Encoding = Encoding.GetEncoding(28591)
+    ' The NAME=VALUE pairs of the command line: the values the pump starts with and FD puts back.
+    Private StartingValues As String()
 
     Sub Main(args As String())
-        For Each pair In args.Skip(1)
+        StartingValues = args.Skip(1).ToArray()
+        For Each pair In StartingValues
             Answer(pair)
         Next
         Dim listener As New TcpListener(IPAddress.Loopback, CInt(args(0)))
@@ -67,6 +70,9 @@ Module PumpStandIn
             Return If(Values.ContainsKey(name), Values(name), "?") & vbCrLf
         ElseIf command = "FD" Then
             Values.Clear()
+            For Each pair In StartingValues
+                Answer(pair)
+            Next
         End If
         Return ""
     End Function

@@ -113,6 +113,27 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
+    Public Sub AReadQueuedBeforeAWriteDoesNotPutTheOldValueBack()
+        Ui.Run(Sub()
+                   Dim pump As New TestPump()
+                   pump.Answers("PR VE") = "4"
+                   pump.Answers("PR DP") = "2"
+                   Dim form = Ui.Connect(pump)
+                   Assert.True(Ui.WaitFor(Function() form.NumericUpDownDispensePort.Value = 2))
+                   form.Get_Info()
+                   form.NumericUpDownDispensePort.Value = 3
+                   ' Once DP=3 has gone out, the PR DP queued before it has been answered; the
+                   ' next read goes out only when nothing else is waiting.
+                   Assert.True(Ui.WaitFor(Function() pump.Commands().Contains("DP=3")))
+                   Dim seen = pump.Lines.Count
+                   Assert.True(Ui.WaitFor(Function() pump.Lines.Skip(seen).Any(Function(l) l.StartsWith("PR "))))
+                   Assert.Equal(3D, form.NumericUpDownDispensePort.Value)
+                   Assert.Equal("DP=3", pump.Commands().Last(Function(c) c.StartsWith("DP=")))
+                   Ui.Close(form)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PauseHoldsTheQueue()
         Ui.Run(Sub()
                    Dim pump As New TestPump()

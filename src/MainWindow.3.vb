@@ -80,17 +80,16 @@ Partial Public Class MainWindow
                     ' testValue records the last step reached and is shown in the error message.
                     testValue = 0
                     commandTransaction.connection = True
-                    ' This buffer holds 101 bytes, and unfilled slots remain zero and are appended
-                    ' as NUL characters.
+                    ' This buffer holds 101 bytes; only the bytes the read filled are appended.
                     Dim instream(100) As Byte
                     testValue = 2
                     If (ClientSocket.GetStream().DataAvailable) Then
                         testValue = 3
                         Try
-                            ClientSocket.GetStream().Read(instream, 0, instream.Length)
+                            Dim count As Integer = ClientSocket.GetStream().Read(instream, 0, instream.Length)
                             testValue = 4
                             commandTransaction.responseBeforeCommand = String.Empty
-                            For Each asciibyte In instream
+                            For Each asciibyte In instream.Take(count)
                                 commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & ChrW(asciibyte)
                             Next
                         Catch ex As Exception
@@ -112,11 +111,10 @@ Partial Public Class MainWindow
                     ClientSocket.GetStream().Read(instream2, 0, instream2.Length)
                     testValue = 7
                     commandTransaction.responseFull = String.Empty
-                    ' Bytes below 32 are dropped, including the zero padding, CR, LF, ACK (6) and
-                    ' NAK (21), so ackReceived and nakReceived can only be set from serial
-                    ' replies.
+                    ' Bytes below 32 are dropped, including the zero padding, CR and LF, but ACK (6)
+                    ' and NAK (21) are kept so that ackReceived and nakReceived are set as on serial.
                     For Each asciibyte In instream2
-                        If (asciibyte > 31) Then commandTransaction.responseFull = commandTransaction.responseFull & ChrW(asciibyte)
+                        If (asciibyte > 31 Or asciibyte = 6 Or asciibyte = 21) Then commandTransaction.responseFull = commandTransaction.responseFull & ChrW(asciibyte)
                     Next
                     testValue = 8
                 Else
@@ -152,11 +150,13 @@ Partial Public Class MainWindow
                     If commandTransaction.responseFull.Contains(Convert.ToString(Chr(6))) Then commandTransaction.ackReceived = True
                     If commandTransaction.responseFull.Contains(Convert.ToString(Chr(21))) Then commandTransaction.nakReceived = True
                     If commandTransaction.responseFull.Contains(commandTransaction.originalCommand) Then
-                        ' The echo is assumed to start at position 0, and only the terminator is
-                        ' skipped. For example, a converted command "PR X" plus CR has length 5,
-                        ' so the text from index 4 onward is kept. A reply shorter than that makes
-                        ' Substring throw, which silently skips the rest of the parsing.
-                        Dim startIndex As Integer = commandTransaction.convertedCommand.Count - 1
+                        ' The echo is the converted command less its terminator, placed by where the
+                        ' command stands in the reply, so text before it or a prefix the device did
+                        ' not echo is allowed for. For example, a converted command "PR X" plus CR
+                        ' has length 5, so with the echo at 0 the text from index 4 onward is kept.
+                        ' A reply that ends inside the echo leaves nothing.
+                        Dim echoStart As Integer = commandTransaction.responseFull.IndexOf(commandTransaction.originalCommand, StringComparison.Ordinal) - commandTransaction.convertedCommand.IndexOf(commandTransaction.originalCommand, StringComparison.Ordinal)
+                        Dim startIndex As Integer = Math.Min(echoStart + commandTransaction.convertedCommand.Count - 1, commandTransaction.responseFull.Count)
                         Dim endIndex As Integer = commandTransaction.responseFull.Count
                         commandTransaction.echoed = True
                         commandTransaction.responseWithoutEcho = commandTransaction.responseFull.Substring(startIndex, endIndex - startIndex)
@@ -167,9 +167,13 @@ Partial Public Class MainWindow
                     j = 0
                     While j < commandTransaction.responseWithoutEcho.Count
                         Dim c As Char = commandTransaction.responseWithoutEcho.ElementAt(j)
-                        ' Digits, '-' and '.' are gathered from anywhere in the reply and joined,
-                        ' so "X=-1.5 V2" yields "-1.52".
-                        If (c = "-" Or c = "." Or c = "0" Or c = "1" Or c = "2" Or c = "3" Or c = "4" Or c = "5" Or c = "6" Or c = "7" Or c = "8" Or c = "9") Then commandTransaction.responseNumeric = commandTransaction.responseNumeric & c
+                        ' Digits, '-' and '.' are gathered up to the end of the first number in the
+                        ' reply, so "X=-1.5 V2" yields "-1.5".
+                        If (c = "-" Or c = "." Or c = "0" Or c = "1" Or c = "2" Or c = "3" Or c = "4" Or c = "5" Or c = "6" Or c = "7" Or c = "8" Or c = "9") Then
+                            commandTransaction.responseNumeric = commandTransaction.responseNumeric & c
+                        ElseIf commandTransaction.responseNumeric.Count > 0 Then
+                            Exit While
+                        End If
                         j = j + 1
 
                     End While
@@ -199,7 +203,7 @@ Partial Public Class MainWindow
             If t.originalCommand <> "" Then
                 Dim reply As String = t.responseWithoutEcho.Trim()
                 If t.connection And t.shouldPrint Then
-                    Dim before As String = t.responseBeforeCommand.Replace(Chr(0), "").Trim()
+                    Dim before As String = t.responseBeforeCommand.Trim()
                     If before <> "" Then RichTextBoxTerminalLog.AppendText(before & vbNewLine)
                     If CheckBoxLogMode.Checked Then
                         RichTextBoxTerminalLog.AppendText(t.timeStamp & " " & t.originalCommand & " " & t.responesFullNonPrinting & vbNewLine)
@@ -281,9 +285,9 @@ Partial Public Class MainWindow
 #End Region
 
     Public Function trunc(ByVal value As Double) As Double
-        ' CInt rounds to even rather than truncating: 1.23456 becomes 1234.56, then 1235, then
-        ' 1.235. Values above about 2,147,483.647 in magnitude overflow Int32 and throw.
-        Dim e As Integer = CInt(value * 1000)
+        ' Cuts off past the third decimal: 1.23456 becomes 1234.56, then 1234, then 1.234. Decimal
+        ' keeps 0.29 * 1000 at 290 where Double gives 289.99..., and holds large values.
+        Dim e As Decimal = Fix(CDec(value) * 1000)
         value = e / 1000
         Return value
     End Function

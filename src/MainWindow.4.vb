@@ -32,6 +32,8 @@ Partial Public Class MainWindow
         'Ethernet Connection
         ElseIf EthernetToolStripMenuItem.Checked Then
             Try
+                ' The previous client, connected or failed, is closed before it is replaced.
+                ClientSocket.Close()
                 ClientSocket = New System.Net.Sockets.TcpClient()
                 ClientSocket.ReceiveTimeout = 2000
                 ClientSocket.SendTimeout = 1000
@@ -322,6 +324,7 @@ Partial Public Class MainWindow
                 End If
             End If
         Loop Until line Is Nothing
+        Reader.Close()
 
         ProgramErrors = ProgramErrors & "File sent." & vbNewLine & "File line count is: " & lineCount & vbNewLine
 

@@ -54,10 +54,14 @@ Partial Public Class MainWindow
         If TextBoxDeviceName.Text.Count > 1 Then
             'Restrict input
             TextBoxDeviceName.Text = TextBoxDeviceName.Text.ElementAt(1)
+            ' Assigning Text inside this handler raises TextChanged again. The nested call sees a
+            ' single character and runs the rest of the handler for it, so the name is sent once.
+            Exit Sub
         End If
-        ' Assigning Text inside this handler raises TextChanged again. The nested call sees a
-        ' single character and runs the rest of the handler for it.
-        TextBoxDeviceName.Text = UCase(TextBoxDeviceName.Text) ' Set it to UC
+        If TextBoxDeviceName.Text <> UCase(TextBoxDeviceName.Text) Then
+            TextBoxDeviceName.Text = UCase(TextBoxDeviceName.Text) ' Set it to UC
+            Exit Sub
+        End If
         ' Putting the caret after the only character makes the next keystroke land at index 1,
         ' which the truncation above relies on.
         TextBoxDeviceName.SelectionStart = 1 ' start at pos 1
@@ -119,8 +123,12 @@ Partial Public Class MainWindow
 
     Private Sub ButtonPDF_Click(sender As Object, e As EventArgs) Handles ButtonPDF.Click
         ' The relative file name resolves against the current working directory and opens in the
-        ' shell's associated viewer. If the file is not found there, Process.Start throws.
-        Process.Start("pem050_manual_v205.pdf")
+        ' shell's associated viewer. If the file is not found there, the error is shown.
+        Try
+            Process.Start("pem050_manual_v205.pdf")
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
     End Sub
 
     Private Sub ButtonStartConstRun_Click(sender As Object, e As EventArgs) Handles ButtonStartConstRun.Click
@@ -234,8 +242,7 @@ Partial Public Class MainWindow
             ' _standardFirmwareVersion, and only 5, 6 and 7 have notes.
             Case 0
 
-                ' A standard version other than 5, 6 or 7 leaves ErrorMsg empty and still reaches
-                ' the MsgBox below.
+                ' A standard version other than 5, 6 or 7 has no entry either, as an unknown version.
                 Select Case _standardFirmwareVersion
                     Case 5
                         ErrorMsg = "Standard Firmware See Manual:" & vbCrLf
@@ -261,6 +268,10 @@ Partial Public Class MainWindow
                         ErrorMsg = ErrorMsg & "                issue when pump is empty " & vbCrLf
                         ErrorMsg = ErrorMsg & "             3. Added dispense amount auto recovery " & vbCrLf
                         ErrorMsg = ErrorMsg & "                after dispense is complete."
+                    Case Else
+                        ErrorHappened = 1
+                        ErrorMsg = "No Notes Available"
+                        Return ErrorHappened
 
                 End Select
             Case 1

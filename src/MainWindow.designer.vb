@@ -985,9 +985,9 @@ Partial Class MainWindow
         Me.NumericUpDownDispenseHold.Dock = System.Windows.Forms.DockStyle.Fill
         Me.NumericUpDownDispenseHold.Location = New System.Drawing.Point(433, 115)
         Me.NumericUpDownDispenseHold.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeStatusAndTerminal()
+        Me.InitializeValvesUpdateAndAdvanced()
+        Me.InitializeFirmwareTabs()
     End Sub
 
 End Class

@@ -2,7 +2,7 @@ Partial Class MainWindow
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeValvesUpdateAndAdvanced()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainWindow))
         Me.ButtonTerminalSend1.Location = New System.Drawing.Point(228, 20)
         Me.ButtonTerminalSend1.Name = "ButtonTerminalSend1"

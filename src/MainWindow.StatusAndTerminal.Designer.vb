@@ -5,7 +5,7 @@ Partial Class MainWindow
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeStatusAndTerminal()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainWindow))
         Me.NumericUpDownDispenseHold.Name = "NumericUpDownDispenseHold"
         Me.NumericUpDownDispenseHold.Size = New System.Drawing.Size(96, 22)

@@ -5,7 +5,7 @@ Partial Class MainWindow
  'It can be modified using the Windows Form Designer.  
  'Do not modify it using the code editor.
  <System.Diagnostics.DebuggerStepThrough()>
- Private Sub InitializeComponentPart4()
+ Private Sub InitializeFirmwareTabs()
   Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainWindow))
   Me.ButtonCK1.UseVisualStyleBackColor = True
   Me.ButtonCK0.FlatStyle = System.Windows.Forms.FlatStyle.Flat

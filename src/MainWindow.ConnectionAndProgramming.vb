@@ -89,46 +89,35 @@ Partial Public Class MainWindow
     ''' </summary>
     Public Function checkSum(ByVal Sendvalue As String) As String
 
-        Dim t1 As Integer
-        Dim t2 As Integer
-        Dim t3 As Byte
-        Dim t4 As Byte
-        Dim t5 As Byte
-        t1 = 0
-        t2 = 0
-        t3 = 0
-        t4 = 0
-        t5 = 0
-        t1 = 0
-        While t1 < Sendvalue.Length
+        Dim index As Integer
+        Dim sum As Integer
+        Dim lowByte As Byte
+        Dim inverted As Byte
+        Dim negated As Byte
+        While index < Sendvalue.Length
             ' Only the low 8 bits of this running sum are used after masking below.
-            t2 = t2 + Asc(Sendvalue.ElementAt(t1))
-            t1 = t1 + 1
+            sum = sum + Asc(Sendvalue.ElementAt(index))
+            index = index + 1
         End While
 
-        t3 = 0
-        t3 = t2 And 255
+        lowByte = sum And 255
 
-        t4 = 0
-        ' 255 Xor t3 plus 1 equals 256 - t3, so t3 + t5 is 0 modulo 256.
-        t4 = 255 Xor t3
+        ' 255 Xor lowByte plus 1 equals 256 - lowByte, so lowByte + negated is 0 modulo 256.
+        inverted = 255 Xor lowByte
 
-        t5 = 0
-        ' When t3 is 0 the sum would be 256 and overflow a Byte, so that case maps straight to 0.
-        If t4 = 255 Then
-            t5 = 0
+        ' When lowByte is 0 the sum would be 256 and overflow a Byte, so that case maps straight to 0.
+        If inverted = 255 Then
+            negated = 0
         Else
-            t5 = t4 + 1
+            negated = inverted + 1
         End If
 
-        Dim t6 As Byte
-        t6 = 0
         ' Setting bit 7 keeps the result in 128..255 for every input.
-        t6 = t5 Or 128
+        Dim checkByte As Byte = negated Or 128
 
         ' Chr maps 128..255 through the current system code page, so the character returned
         ' depends on the locale.
-        Return Chr(t6)
+        Return Chr(checkByte)
 
     End Function
 
@@ -570,10 +559,9 @@ Partial Public Class MainWindow
     End Function
 
     ''' <summary>
-    ''' Bound to Enter (focus), not TextUpdate: once the terminal input gets focus, pressing the
-    ''' Enter key clicks ButtonTerminalSend1.
+    ''' Once the terminal input gets focus, pressing the Enter key clicks ButtonTerminalSend1.
     ''' </summary>
-    Private Sub ComboBoxTerminalInput1_TextUpdate(sender As Object, e As EventArgs) Handles ComboBoxTerminalInput1.Enter
+    Private Sub ComboBoxTerminalInput1_Enter(sender As Object, e As EventArgs) Handles ComboBoxTerminalInput1.Enter
         AcceptButton = ButtonTerminalSend1
     End Sub
 End Class

@@ -25,8 +25,8 @@ Partial Public Class MainWindow
     Private ProgramErrors As String = ""
     'holds the number of program errors so they can be displayed
     Private ProgramErrorsCount As Integer = 0
-    'test value for run program testing
-    Dim testValue As Integer = 0
+    'last step of a send and receive reached, shown in its error message
+    Dim exchangeStep As Integer = 0
     'tracks if the edit changed is being called by clicking on the dispense amount or speed value. 
     Dim dispenseEditing As Boolean = False
 
@@ -247,7 +247,6 @@ Partial Public Class MainWindow
 
     Private Sub ToolStripComboBoxPortName_DropDown(sender As Object, e As EventArgs) Handles ToolStripComboBoxPortName.DropDown
 
-        Dim Port As Integer = 1
         ' The list is cleared and refilled on every drop-down, so ports added or removed since the
         ' last look are shown.
         ToolStripComboBoxPortName.Items.Clear()

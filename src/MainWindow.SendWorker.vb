@@ -15,12 +15,10 @@ Partial Public Class MainWindow
         ' The parts are not zero-padded, so 9:05:03 appears as "9:5:3".
         commandTransaction.timeStamp = TimeNow.Hour.ToString & ":" & TimeNow.Minute.ToString & ":" & TimeNow.Second.ToString
 
-        If SendBuffer.Count = 0 Then
-        ElseIf SendBuffer.Count > 0 Then
-            Dim SendEventArguments As ArrayList = New ArrayList()
+        If SendBuffer.Count > 0 Then
             ' Each queue entry is an ArrayList of command, print flag and program code, in that
             ' order.
-            SendEventArguments = SendBuffer.Item(0)
+            Dim SendEventArguments As ArrayList = SendBuffer.Item(0)
             commandTransaction.originalCommand = SendEventArguments.Item(0)
             commandTransaction.shouldPrint = SendEventArguments.Item(1)
             commandTransaction.programCode = SendEventArguments.Item(2)
@@ -50,9 +48,9 @@ Partial Public Class MainWindow
             ' The Integer flags are combined bitwise, so a nonzero result (either flag set) ends
             ' the line with LF, while plain commands end with CR.
             If UseChecksum Or UseAddressPrefix Then
-                commandTransaction.convertedCommand = commandTransaction.convertedCommand & Chr(10)
+                commandTransaction.convertedCommand = commandTransaction.convertedCommand & vbLf
             Else
-                commandTransaction.convertedCommand = commandTransaction.convertedCommand & Chr(13)
+                commandTransaction.convertedCommand = commandTransaction.convertedCommand & vbCr
             End If
 
             Try
@@ -77,17 +75,17 @@ Partial Public Class MainWindow
                     End While
 
                 ElseIf ClientSocket.Connected Then
-                    ' testValue records the last step reached and is shown in the error message.
-                    testValue = 0
+                    ' exchangeStep records the last step reached and is shown in the error message.
+                    exchangeStep = 0
                     commandTransaction.connection = True
                     ' This buffer holds 101 bytes; only the bytes the read filled are appended.
                     Dim instream(100) As Byte
-                    testValue = 2
+                    exchangeStep = 2
                     If (ClientSocket.GetStream().DataAvailable) Then
-                        testValue = 3
+                        exchangeStep = 3
                         Try
                             Dim count As Integer = ClientSocket.GetStream().Read(instream, 0, instream.Length)
-                            testValue = 4
+                            exchangeStep = 4
                             commandTransaction.responseBeforeCommand = String.Empty
                             For Each asciibyte In instream.Take(count)
                                 commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & ChrW(asciibyte)
@@ -101,22 +99,22 @@ Partial Public Class MainWindow
                     ' Each character goes out as its own byte, as on the serial line, so the checksum
                     ' character (128 to 255) is not lost to ASCII's "?".
                     OutStream = commandTransaction.convertedCommand.Select(Function(c) CByte(Asc(c))).ToArray()
-                    testValue = 5
+                    exchangeStep = 5
                     ClientSocket.GetStream().Write(OutStream, 0, OutStream.Length)
-                    testValue = 6
+                    exchangeStep = 6
                     Wait(50)
                     Dim instream2(100) As Byte
                     ' A single Read takes at most 101 bytes. Any remainder is collected before the
                     ' next command.
                     ClientSocket.GetStream().Read(instream2, 0, instream2.Length)
-                    testValue = 7
+                    exchangeStep = 7
                     commandTransaction.responseFull = String.Empty
                     ' Bytes below 32 are dropped, including the zero padding, CR and LF, but ACK (6)
                     ' and NAK (21) are kept so that ackReceived and nakReceived are set as on serial.
                     For Each asciibyte In instream2
                         If (asciibyte > 31 Or asciibyte = 6 Or asciibyte = 21) Then commandTransaction.responseFull = commandTransaction.responseFull & ChrW(asciibyte)
                     Next
-                    testValue = 8
+                    exchangeStep = 8
                 Else
                     commandTransaction.connection = False
                 End If
@@ -124,9 +122,9 @@ Partial Public Class MainWindow
 
                 If ClientSocket.Connected Or SerialPort1.IsOpen Then
                     If CheckBoxShowAllComErrors.Checked Then
-                        commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & Chr(13) & Chr(10) & " Message Send/Receive Error: " & testValue & " " & ex.Message
+                        commandTransaction.responseBeforeCommand = commandTransaction.responseBeforeCommand & vbCrLf & " Message Send/Receive Error: " & exchangeStep & " " & ex.Message
                     Else
-                        MsgBox("Message Send/Receive Error: " & testValue & ", " & ex.Message)
+                        MsgBox("Message Send/Receive Error: " & exchangeStep & ", " & ex.Message)
                     End If
                 End If
             End Try
@@ -139,16 +137,16 @@ Partial Public Class MainWindow
                         ' Printable ASCII from 32 to 126 is copied as is. Any other character is
                         ' written as its code, for example CR as "<13>".
                         If (Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) > 31) And (Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) < 127) Then
-                            commandTransaction.responesFullNonPrinting = commandTransaction.responesFullNonPrinting & commandTransaction.responseFull.Substring(j, 1)
+                            commandTransaction.responseFullNonPrinting = commandTransaction.responseFullNonPrinting & commandTransaction.responseFull.Substring(j, 1)
                         Else
-                            commandTransaction.responesFullNonPrinting = commandTransaction.responesFullNonPrinting & "<" & Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) & ">"
+                            commandTransaction.responseFullNonPrinting = commandTransaction.responseFullNonPrinting & "<" & Convert.ToInt32(CChar(commandTransaction.responseFull.Substring(j, 1))) & ">"
                         End If
                         j = j + 1
                     End While
 
                     If commandTransaction.responseFull.Contains("?") Then commandTransaction.questionReceived = True
-                    If commandTransaction.responseFull.Contains(Convert.ToString(Chr(6))) Then commandTransaction.ackReceived = True
-                    If commandTransaction.responseFull.Contains(Convert.ToString(Chr(21))) Then commandTransaction.nakReceived = True
+                    If commandTransaction.responseFull.Contains(Chr(6)) Then commandTransaction.ackReceived = True
+                    If commandTransaction.responseFull.Contains(Chr(21)) Then commandTransaction.nakReceived = True
                     If commandTransaction.responseFull.Contains(commandTransaction.originalCommand) Then
                         ' The echo is the converted command less its terminator, placed by where the
                         ' command stands in the reply, so text before it or a prefix the device did
@@ -206,7 +204,7 @@ Partial Public Class MainWindow
                     Dim before As String = t.responseBeforeCommand.Trim()
                     If before <> "" Then RichTextBoxTerminalLog.AppendText(before & vbNewLine)
                     If CheckBoxLogMode.Checked Then
-                        RichTextBoxTerminalLog.AppendText(t.timeStamp & " " & t.originalCommand & " " & t.responesFullNonPrinting & vbNewLine)
+                        RichTextBoxTerminalLog.AppendText(t.timeStamp & " " & t.originalCommand & " " & t.responseFullNonPrinting & vbNewLine)
                     Else
                         RichTextBoxTerminalLog.AppendText(t.originalCommand & vbNewLine)
                         If reply <> "" Then RichTextBoxTerminalLog.AppendText(reply & vbNewLine)
@@ -268,7 +266,7 @@ Partial Public Class MainWindow
     ''' </summary>
     Private Sub ShowProgrammingProgress(t As sendResult)
         If t.questionReceived Or t.nakReceived Or Not t.responded Then
-            ProgramErrors = ProgramErrors & "Error: " & t.originalCommand & " replied: " & t.responesFullNonPrinting & vbNewLine
+            ProgramErrors = ProgramErrors & "Error: " & t.originalCommand & " replied: " & t.responseFullNonPrinting & vbNewLine
             ProgramErrorsCount += 1
         End If
         ' What is still queued for programming is not done yet.
@@ -287,9 +285,7 @@ Partial Public Class MainWindow
     Public Function trunc(ByVal value As Double) As Double
         ' Cuts off past the third decimal: 1.23456 becomes 1234.56, then 1234, then 1.234. Decimal
         ' keeps 0.29 * 1000 at 290 where Double gives 289.99..., and holds large values.
-        Dim e As Decimal = Fix(CDec(value) * 1000)
-        value = e / 1000
-        Return value
+        Return Fix(CDec(value) * 1000) / 1000
     End Function
 
 End Class

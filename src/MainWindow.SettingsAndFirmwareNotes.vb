@@ -1,14 +1,10 @@
 Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
-
     ''' <summary>
-    ''' This handles the combo box's Enter event despite its name. Focusing the terminal input makes
-    ''' Enter press ButtonTerminalSend2.
+    ''' Focusing the terminal input makes Enter press ButtonTerminalSend2.
     ''' </summary>
-    Private Sub ComboBoxTerminalInput2_TextUpdate(sender As Object, e As EventArgs) Handles ComboBoxTerminalInput2.Enter
+    Private Sub ComboBoxTerminalInput2_Enter(sender As Object, e As EventArgs) Handles ComboBoxTerminalInput2.Enter
         Me.AcceptButton = ButtonTerminalSend2
     End Sub
 
@@ -493,7 +489,7 @@ Partial Public Class MainWindow
     End Sub
 
     ''' <summary>
-    ''' PS pauses the current run, and ResumeButton's RS continues it. Neither checks the pump state
+    ''' PS pauses the current run, and ButtonResume's RS continues it. Neither checks the pump state
     ''' first.
     ''' </summary>
     Private Sub ButtonPause_Click(sender As Object, e As EventArgs) Handles ButtonPause.Click

@@ -2,9 +2,6 @@
 Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form
 
-    'Background worker timer to check if there are commands in the buffer to send
-
-
     Private commandTransaction As sendResult            'Object to hold a command transaction
 
     'Ehternet client temporary objects

@@ -9,7 +9,7 @@ Public Class sendResult
     Public tag As String = ""
     Public responseBeforeCommand As String = ""
     Public responseFull As String = ""
-    Public responesFullNonPrinting As String = ""
+    Public responseFullNonPrinting As String = ""
     Public responseWithoutEcho As String = ""
     Public responseNumeric As String = ""
     Public shouldPrint As Boolean

@@ -243,9 +243,9 @@ Partial Public Class MainWindow
             Case "VE"
                 _veValue = t.responseInteger
         End Select
-        Dim field As Control = FindTaggedControl(t.tag)
         ' A write of the same name still queued is newer than this reply; leave the field as the user set it.
         If SendBuffer.Cast(Of ArrayList)().Any(Function(items) CStr(items(0)).StartsWith(t.tag & "=")) Then Exit Sub
+        Dim field As Control = FindTaggedControl(t.tag)
         If TypeOf field Is NumericUpDown Then
             If dispenseEditing And (t.tag = "DT" Or t.tag = "DV") Then Exit Sub
             Dim box As NumericUpDown = field
